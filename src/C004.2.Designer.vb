@@ -1,0 +1,6 @@
+Partial Class C004
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+End Class

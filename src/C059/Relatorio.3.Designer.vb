@@ -1,0 +1,5 @@
+Namespace C059
+Partial Class Relatorio
+    Inherits Telerik.Reporting.Report
+End Class
+End Namespace

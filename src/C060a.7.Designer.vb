@@ -1,0 +1,5 @@
+Partial Class C060a
+    Inherits Telerik.Reporting.Report
+    Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+End Class

@@ -1,0 +1,4 @@
+Partial Class C060a
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FichaAmortizacoes
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FichaInventario
+    Inherits Telerik.Reporting.Report
+
+End Class

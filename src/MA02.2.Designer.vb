@@ -1,0 +1,6 @@
+Partial Class MA02
+    Inherits Telerik.Reporting.Report
+
+    Private WithEvents pbLogoEsquerda As Telerik.Reporting.PictureBox
+    Private WithEvents pbLogoDireita As Telerik.Reporting.PictureBox
+End Class

@@ -1,0 +1,5 @@
+Namespace POCE46
+Partial Public Class Relatorio
+    Inherits Telerik.Reporting.Report
+End Class
+End Namespace

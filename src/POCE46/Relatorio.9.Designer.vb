@@ -1,0 +1,7 @@
+Namespace POCE46
+Partial Class Relatorio
+
+    Inherits Telerik.Reporting.Report
+
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Partial Class RelatorioMapaBensInventariados_F4
+    Inherits Telerik.Reporting.Report
+
+End Class

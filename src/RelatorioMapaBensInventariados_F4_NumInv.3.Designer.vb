@@ -1,0 +1,4 @@
+Partial Class RelatorioMapaBensInventariados_F4_NumInv
+    Inherits Telerik.Reporting.Report
+
+End Class
