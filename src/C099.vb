@@ -45,6 +45,7 @@ Partial Public Class C099
 
         Public Property Responsavel As String
         Public Property Localidade As String
+        Public Property MostraDataImpressao As Boolean = True
         Public Property OresponsavelEmDia As String
         Public Property OresponsavelEmMes As String
         Public Property OresponsavelEmAno As String

@@ -44,6 +44,7 @@ Public Class C100
         Public Property Dados As List(Of Linhas)
         Public Property Responsavel As String
         Public Property Localidade As String
+        Public Property MostraDataImpressao As Boolean = True
         ''' <summary>
         ''' Day, month and year print as "Em {Localidade}, {dia} de {mes} de {ano}".
         ''' </summary>

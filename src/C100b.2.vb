@@ -12,6 +12,7 @@ Partial Public Class C100b
 
         Public Property Responsavel As String
         Public Property Localidade As String
+        Public Property MostraDataImpressao As Boolean = True
 
         Public Property OresponsavelEmDia As String
         Public Property OresponsavelEmMes As String

@@ -147,7 +147,7 @@ Partial Public Class C104
     Public Sub New()
         InitializeComponent()
 
-        SetDadosComuns(Me)
+        Utils.SetDadosComuns(Me)
 
     End Sub
     ''' <summary>
@@ -181,7 +181,7 @@ Partial Public Class C104
         ' does not run.
         For count As Integer = item.NomesColunas.Count + 1 To 10
 
-            HideColumnGroup(Table1, "groupFF" & count, 1)
+            Utils.HideColumnGroup(Table1, "groupFF" & count, 1)
         Next
 
 
