@@ -780,7 +780,7 @@ Partial Class MA02
         '
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox23.Value = "Salário base"
+        Me.TextBox23.Value = "Salário base descontado por faltas"
         '
         'TextBox36
         '
@@ -798,7 +798,7 @@ Partial Class MA02
         '
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox24.Value = "Remunerações"
+        Me.TextBox24.Value = "Remunerações descontadas por faltas"
         '
         'TextBox37
         '
@@ -816,7 +816,7 @@ Partial Class MA02
         '
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox25.Value = "%"
+        Me.TextBox25.Value = "Fundo de pensões (escola) %"
         '
         'TextBox38
         '
@@ -834,7 +834,7 @@ Partial Class MA02
         '
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox28.Value = "Financiamento do sistema educativo"
+        Me.TextBox28.Value = "Fundo de pensões (escola): financiamento do sistema educativo"
         '
         'TextBox41
         '
@@ -852,7 +852,7 @@ Partial Class MA02
         '
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox26.Value = "Fundo educativo"
+        Me.TextBox26.Value = "Fundo de pensões (escola): fundo educativo"
         '
         'TextBox45
         '
@@ -870,7 +870,7 @@ Partial Class MA02
         '
         Me.TextBox31.Name = "TextBox31"
         Me.TextBox31.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox31.Value = "%"
+        Me.TextBox31.Value = "Fundo de pensões (pessoal) %"
         '
         'TextBox42
         '
@@ -888,7 +888,7 @@ Partial Class MA02
         '
         Me.TextBox47.Name = "TextBox47"
         Me.TextBox47.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.12R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
-        Me.TextBox47.Value = "Valor"
+        Me.TextBox47.Value = "Fundo de pensões (pessoal): valor"
         '
         'TextBox51
         '
