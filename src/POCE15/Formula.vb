@@ -20,7 +20,7 @@ Public Class Formula
     Public ReadOnly Property NotaExplicativa As String
         Get
             Dim str As String = Nothing
-            If TipoRelatorioAimplementar = TipoRelatorio.QuadroA22_Ensino_custosDirectosags Then
+            If TipoRelatorioAimplementar = TipoRelatorio.QuadroA22_Ensino_custosTotaisExercicioEconomico Then
                 str = ""
             Else If TipoRelatorioAimplementar = TipoRelatorio.QuadroA23_Ensino_custosTotaisActividadesConcluidas Then
                 str = "Nota explicativa. - Este quadro inclui todos os custos acumulados das actividades de ensino concluídas neste exercício económico."
@@ -34,7 +34,7 @@ Public Class Formula
     Public ReadOnly Property Titulo As String
         Get
             Dim str As String = Nothing
-            If TipoRelatorioAimplementar = TipoRelatorio.QuadroA22_Ensino_custosDirectosags Then
+            If TipoRelatorioAimplementar = TipoRelatorio.QuadroA22_Ensino_custosTotaisExercicioEconomico Then
                 str = "Ensino - custos directos (com imputação de custos p/aluno)"
             Else If TipoRelatorioAimplementar = TipoRelatorio.QuadroA23_Ensino_custosTotaisActividadesConcluidas Then
                 str = "Ensino (custos diretos e indiretos com imputação de custos p/aluno)"
@@ -47,7 +47,7 @@ Public Class Formula
     Public ReadOnly Property Quadro As String
         Get
             Dim str As String = Nothing
-            If TipoRelatorioAimplementar = TipoRelatorio.QuadroA22_Ensino_custosDirectosags Then
+            If TipoRelatorioAimplementar = TipoRelatorio.QuadroA22_Ensino_custosTotaisExercicioEconomico Then
                 str = "Quadro A22"
             Else If TipoRelatorioAimplementar = TipoRelatorio.QuadroA23_Ensino_custosTotaisActividadesConcluidas Then
                 str = "Quadro A23"
