@@ -239,7 +239,12 @@ Namespace Telerik.Reporting
     End Class
 
     Public Class ObjectDataSource
+        Implements ISupportInitialize
         Public Property Name As String
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Public Property DataSource As Object
         Public Property DataMember As String
     End Class
