@@ -20,7 +20,7 @@ Partial Public Class Relatorio
         InitializeComponent()
 
         'Preenche dados comuns a todos os relatórios
-        SetDadosComuns(Me)
+        Utils.SetDadosComuns(Me)
 
     End Sub
 
