@@ -272,7 +272,7 @@ Partial Public Class Relatorio
         CType(Me.TextBox98, Telerik.Reporting.ReportItemBase).Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(1.0R)
         CType(Me.TextBox98, Telerik.Reporting.ReportItemBase).Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         CType(Me.TextBox98, Telerik.Reporting.ReportItemBase).Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox98.Value = "= Format(""{0:0.00}"",Fields.DividaTitulada_Interna_MedioLongoPrazo_Divida_1Janeiro)"
+        Me.TextBox98.Value = "= Format(""{0:0.00}"",Fields.DividaNTitulada_Interna_MedioLongoPrazo_Divida_1Janeiro)"
         CType(Me.TextBox99, Telerik.Reporting.ReportItem).Docking = Telerik.Reporting.DockingStyle.Left
         CType(Me.TextBox99, Telerik.Reporting.ReportItem).Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(6.179999351501465R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0R, Double)))
         CType(Me.TextBox99, Telerik.Reporting.ReportItemBase).Name = "TextBox99"
@@ -286,7 +286,7 @@ Partial Public Class Relatorio
         CType(Me.TextBox99, Telerik.Reporting.ReportItemBase).Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(1.0R)
         CType(Me.TextBox99, Telerik.Reporting.ReportItemBase).Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         CType(Me.TextBox99, Telerik.Reporting.ReportItemBase).Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox99.Value = "= Format(""{0:0.00}"",Fields.DividaTitulada_Interna_MedioLongoPrazo_Aumentos_Constituicao)"
+        Me.TextBox99.Value = "= Format(""{0:0.00}"",Fields.DividaNTitulada_Interna_MedioLongoPrazo_Aumentos_Constituicao)"
         CType(Me.TextBox100, Telerik.Reporting.ReportItem).Docking = Telerik.Reporting.DockingStyle.Left
         CType(Me.TextBox100, Telerik.Reporting.ReportItem).Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(CType(7.6810455322265625R, Double)), Telerik.Reporting.Drawing.Unit.Cm(CType(0R, Double)))
         CType(Me.TextBox100, Telerik.Reporting.ReportItemBase).Name = "TextBox100"
