@@ -18,6 +18,7 @@ Partial Public Class C031
         Public Property MostraDataImpressao As Boolean = True
 
         Public Property Cofre As Double
+        Public Property Deposito As Double
         Public Property Total As Double
 
         Public Property Concelho As String

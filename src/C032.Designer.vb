@@ -102,7 +102,7 @@ Partial Class C032
         Me.TextBox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox3.StyleName = ""
-        Me.TextBox3.Value = "= Sum(Fields.Coluna)"
+        Me.TextBox3.Value = "= Fields.TotalColuna"
         '
         'TextBox4
         '

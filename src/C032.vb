@@ -23,6 +23,12 @@ Partial Public Class C032
         Public Property Escola As String
         Public Property Ano As String
         Public Property LstDados As List(Of Linhas)
+        ' The footer's total: the report reads this Formula, not the rows, so Coluna is summed here.
+        Public ReadOnly Property TotalColuna As Double
+            Get
+                Return LstDados.Sum(Function(x) x.Coluna)
+            End Get
+        End Property
         Public Class Linhas
             Public Property Descricao As String
             ''' <summary>
