@@ -151,7 +151,7 @@ Partial Class C034
         Me.TextBox3.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox3.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox3.StyleName = ""
-        Me.TextBox3.Value = "= Sum(Fields.Coluna1)"
+        Me.TextBox3.Value = "= Fields.Totais.Coluna1"
         '
         'groupHeaderSection
         '
@@ -1081,7 +1081,7 @@ Partial Class C034
         Me.TextBox36.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox36.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox36.StyleName = ""
-        Me.TextBox36.Value = "= Sum(Fields.Coluna2)"
+        Me.TextBox36.Value = "= Fields.Totais.Coluna2"
         '
         'TextBox37
         '
@@ -1104,7 +1104,7 @@ Partial Class C034
         Me.TextBox37.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox37.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox37.StyleName = ""
-        Me.TextBox37.Value = "= Sum(Fields.Coluna3)"
+        Me.TextBox37.Value = "= Fields.Totais.Coluna3"
         '
         'TextBox38
         '
@@ -1127,7 +1127,7 @@ Partial Class C034
         Me.TextBox38.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox38.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox38.StyleName = ""
-        Me.TextBox38.Value = "= Sum(Fields.Coluna4)"
+        Me.TextBox38.Value = "= Fields.Totais.Coluna4"
         '
         'TextBox39
         '
@@ -1150,7 +1150,7 @@ Partial Class C034
         Me.TextBox39.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox39.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox39.StyleName = ""
-        Me.TextBox39.Value = "= Sum(Fields.Coluna5)"
+        Me.TextBox39.Value = "= Fields.Totais.Coluna5"
         '
         'TextBox40
         '
@@ -1173,7 +1173,7 @@ Partial Class C034
         Me.TextBox40.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox40.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox40.StyleName = ""
-        Me.TextBox40.Value = "= Sum(Fields.Coluna6)"
+        Me.TextBox40.Value = "= Fields.Totais.Coluna6"
         '
         'TextBox41
         '
@@ -1196,7 +1196,7 @@ Partial Class C034
         Me.TextBox41.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox41.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox41.StyleName = ""
-        Me.TextBox41.Value = "= Sum(Fields.Coluna7)"
+        Me.TextBox41.Value = "= Fields.Totais.Coluna7"
         '
         'TextBox42
         '
@@ -1219,7 +1219,7 @@ Partial Class C034
         Me.TextBox42.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox42.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox42.StyleName = ""
-        Me.TextBox42.Value = "= Sum(Fields.Coluna8)"
+        Me.TextBox42.Value = "= Fields.Totais.Coluna8"
         '
         'TextBox43
         '
@@ -1242,7 +1242,7 @@ Partial Class C034
         Me.TextBox43.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox43.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox43.StyleName = ""
-        Me.TextBox43.Value = "= Sum(Fields.Coluna9)"
+        Me.TextBox43.Value = "= Fields.Totais.Coluna9"
         '
         'TextBox44
         '
@@ -1265,7 +1265,7 @@ Partial Class C034
         Me.TextBox44.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox44.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox44.StyleName = ""
-        Me.TextBox44.Value = "= Sum(Fields.Coluna10)"
+        Me.TextBox44.Value = "= Fields.Totais.Coluna10"
         '
         'TextBox45
         '
@@ -1288,7 +1288,7 @@ Partial Class C034
         Me.TextBox45.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox45.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox45.StyleName = ""
-        Me.TextBox45.Value = "= Sum(Fields.Coluna11)"
+        Me.TextBox45.Value = "= Fields.Totais.Coluna11"
         '
         'TextBox46
         '
@@ -1311,7 +1311,7 @@ Partial Class C034
         Me.TextBox46.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox46.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox46.StyleName = ""
-        Me.TextBox46.Value = "= Sum(Fields.Coluna12)"
+        Me.TextBox46.Value = "= Fields.Totais.Coluna12"
         '
         'TextBox47
         '
@@ -1334,7 +1334,7 @@ Partial Class C034
         Me.TextBox47.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox47.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox47.StyleName = ""
-        Me.TextBox47.Value = "= Sum(Fields.Total)"
+        Me.TextBox47.Value = "= Fields.Totais.Total"
         '
         'C062
         '
