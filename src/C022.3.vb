@@ -99,5 +99,52 @@ Partial Public Class C022
     Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox59 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox60 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox73 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox74 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox76 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox77 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox78 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox79 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox80 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox96 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox97 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox98 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox99 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox100 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox101 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox102 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox103 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox104 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox61 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox62 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox63 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox64 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox94 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox95 As Telerik.Reporting.TextBox
+    Friend WithEvents Panel3 As Telerik.Reporting.Panel
+    Friend WithEvents Table4 As Telerik.Reporting.Table
+    Friend WithEvents TextBox65 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox66 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox67 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox68 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox69 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox70 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox72 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox71 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox75 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox81 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox82 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox83 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox84 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox85 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox86 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox87 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox88 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox89 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox90 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox91 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox92 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox93 As Telerik.Reporting.TextBox
+    Friend WithEvents ReportFooterSection1 As Telerik.Reporting.ReportFooterSection
 
 End Class

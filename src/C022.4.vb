@@ -6,8 +6,29 @@ Imports Relatorios.Contabilidade.Util
 
 Partial Public Class C022
     Inherits Telerik.Reporting.Report
+    Public Sub New()
+        Me.InitializeComponent()
+        Utils.SetDadosComuns(Me)
+    End Sub
+
+    Public Sub SetToReport(item As Formula)
+        Me.DataSource = item
+    End Sub
 
     Partial Public Class Formula
+        Public Property TituloRelatorio As String = "Mapa de discriminação de saldos"
+        Public Property NomeRelatorio As String = "C022"
+        Public Property Localidade As String
+        Public Property MostraDataImpressao As Boolean = True
+        Public Property LstDados As New List(Of Linhas)
+        Public Property LstResumo As New List(Of Linhas)
+        Public Property LstCaixa As New List(Of LinhasLivroCaixa)
+        Public Property Responsavel As String
+        Public Property ConselheiroAdministracao As String
+        Public Property OresponsavelEmDia As String
+        Public Property OresponsavelEmMes As String
+        Public Property OresponsavelEmAno As String
+
         ''' <summary>
         ''' The approval date is kept as three separate strings for day, month and year. Nothing
         ''' here checks that they form a valid date or that all three are set together.

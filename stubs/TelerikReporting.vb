@@ -239,9 +239,16 @@ Namespace Telerik.Reporting
     End Class
 
     Public Class ObjectDataSource
+        Implements ISupportInitialize
         Public Property Name As String
         Public Property DataSource As Object
         Public Property DataMember As String
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class TableCell
