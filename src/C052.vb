@@ -1,7 +1,47 @@
 Partial Public Class C052
     Inherits Telerik.Reporting.Report
+    Public Sub New()
+        InitializeComponent()
+        Utils.SetDadosComuns(Me)
+    End Sub
+
+    Public Sub SetToReport(item As Formula)
+        Me.DataSource = item
+    End Sub
 
     Partial Public Class Formula
+        Public Property TituloRelatorio As String = "Mapa mensal por rubrica"
+        Public Property NomeRelatorio As String = "C052"
+        Public Property MostraDataImpressao As Boolean = True
+        ' The rows by heading, and by funding source; each list's totals come from its setter below.
+        Public Property LstDados As New List(Of Linhas)
+        Public Property LstResumo As New List(Of Linhas)
+        Public Property TotalJan As String
+        Public Property TotalFev As String
+        Public Property TotalMar As String
+        Public Property TotalAbr As String
+        Public Property TotalMai As String
+        Public Property TotalJun As String
+        Public Property TotalJul As String
+        Public Property TotalAgo As String
+        Public Property TotalSet As String
+        Public Property TotalOut As String
+        Public Property TotalNov As String
+        Public Property TotalDez As String
+        Public Property Total_Total As String
+        Public Property TotalJanFF As String
+        Public Property TotalFevFF As String
+        Public Property TotalMarFF As String
+        Public Property TotalAbrFF As String
+        Public Property TotalMaiFF As String
+        Public Property TotalJunFF As String
+        Public Property TotalJulFF As String
+        Public Property TotalAgoFF As String
+        Public Property TotalSetFF As String
+        Public Property TotalOutFF As String
+        Public Property TotalNovFF As String
+        Public Property TotalDezFF As String
+        Public Property Total_TotalFF As String
 
         ''' <summary>
         ''' Each value is stored exactly as given. Nothing is parsed, and nothing checks that the
