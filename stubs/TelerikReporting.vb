@@ -247,12 +247,6 @@ Namespace Telerik.Reporting
         End Sub
         Public Property DataSource As Object
         Public Property DataMember As String
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
     End Class
 
     Public Class TableCell
