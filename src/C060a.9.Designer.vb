@@ -20,5 +20,6 @@ Partial Public Class C060a
         Public Property ConselheiroAdministracaoEmAno As String
         Public Property NaoMostrarValores As Boolean
         Public Property AnoInicial As Integer
+        Public Property UnidadeMonetaria As String = "Euro"
     End Class
 End Class

@@ -21,6 +21,7 @@ Partial Public Class C060b
         ''' </summary>
         Public Property NaoMostrarValores As Boolean
         Public Property AnoInicial As Int32
+        Public Property UnidadeMonetaria As String = "Euro"
     End Class
 
 End Class
