@@ -287,6 +287,8 @@ Partial Class C060b
         '
         'TextBox15
         '
+        Me.TextBox15.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule42})
+        Me.TextBox15.Format = "{0:0.00}"
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.6560419797897339R), Telerik.Reporting.Drawing.Unit.Cm(0.54479235410690308R))
         Me.TextBox15.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -304,6 +306,8 @@ Partial Class C060b
         '
         'TextBox20
         '
+        Me.TextBox20.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule42})
+        Me.TextBox20.Format = "{0:0.00}"
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(1.8499999046325684R), Telerik.Reporting.Drawing.Unit.Cm(0.54479235410690308R))
         Me.TextBox20.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid

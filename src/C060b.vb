@@ -1,6 +1,27 @@
 Partial Public Class C060b
     Inherits Telerik.Reporting.Report
 
+    ''' <summary>
+    ''' dados must not be Nothing, because Count and ForEach are called on it.
+    ''' </summary>
+    Public Sub New(dados As List(Of C060b.Formula))
+        InitializeComponent()
+        Utils.SetDadosComuns(Me)
+        Me.DataSource = dados
+
+        ' Max throws on an empty sequence, so an empty list gets 0.
+        Dim totalPaginas As Double = If(dados.Count > 0, dados.Max(Function(x) x.NumPag), 0)
+        ' Every row gets the same page total, so any row can tell whether it is on the last page.
+        dados.ForEach(Sub(x) x.TotalPag = totalPaginas)
+    End Sub
+
+    Private Sub Table8_ItemDataBound(sender As Object, e As EventArgs) Handles Table8.ItemDataBound
+        Dim dados As List(Of Formula) = CType(Me.DataSource, List(Of Formula))
+        ' The totals (Table7) sit in the report footer, which the designer hides: show it once the
+        ' rows of the last page are bound.
+        ReportFooterSection1.Visible = dados.Any(Function(x) x.NumPag = x.TotalPag)
+    End Sub
+
     Partial Public Class Formula
 
 #Region "Propriedades"
