@@ -34,6 +34,14 @@ Namespace Telerik.Reporting.Processing
         End Function
     End Class
 
+    ''' <summary>The rows of one group: its fields are those of the first row.</summary>
+    Friend Class GroupData
+        Inherits List(Of Object)
+        Public Sub New(rows As IEnumerable(Of Object))
+            MyBase.New(rows)
+        End Sub
+    End Class
+
     Friend Class TextWriter
         Private Shared ReadOnly FieldPath As New Regex("\bFields(\.[A-Za-z_][A-Za-z0-9_]*)+", RegexOptions.IgnoreCase)
         Private Shared ReadOnly Embedded As New Regex("\{([^{}]*)\}")
@@ -46,20 +54,35 @@ Namespace Telerik.Reporting.Processing
             Dim first = If(rows Is Nothing, data, rows.FirstOrDefault())
             Sections(Of PageHeaderSection)(rpt, first)
             Sections(Of ReportHeaderSection)(rpt, first)
-            For Each g In rpt.Groups
-                If g.GroupHeader IsNot Nothing Then Process(g.GroupHeader, first)
-            Next
-            For Each d In rpt.Items.OfType(Of DetailSection)()
-                For Each row In If(rows, New List(Of Object) From {data})
-                    Process(d, row)
-                Next
-            Next
-            For Each g In Enumerable.Reverse(rpt.Groups)
-                If g.GroupFooter IsNot Nothing Then Process(g.GroupFooter, first)
-            Next
+            Groups(rpt, 0, If(rows, New List(Of Object) From {data}), rows IsNot Nothing)
             Sections(Of ReportFooterSection)(rpt, first)
             Sections(Of PageFooterSection)(rpt, first)
             rpt.OnItemDataBound()
+        End Sub
+
+        ''' <summary>
+        ''' Each group's header and footer once for each value of its grouping, in the order the
+        ''' rows bring them, around the groups below it and the detail (once a row).
+        ''' </summary>
+        Private Sub Groups(rpt As Report, index As Integer, rows As List(Of Object), isList As Boolean)
+            If index = rpt.Groups.Count Then
+                For Each d In rpt.Items.OfType(Of DetailSection)()
+                    For Each row In rows
+                        Process(d, row)
+                    Next
+                Next
+                Return
+            End If
+            Dim g = rpt.Groups(index)
+            Dim parts = If(isList AndAlso g.Groupings.Count > 0,
+                           rows.GroupBy(Function(r) Convert.ToString(Evaluate(g.Groupings(0).Expression, r))).Select(Function(p) p.ToList()).ToList(),
+                           New List(Of List(Of Object)) From {rows})
+            For Each part In parts
+                Dim groupData As Object = If(isList, New GroupData(part), part.FirstOrDefault())
+                If g.GroupHeader IsNot Nothing Then Process(g.GroupHeader, groupData)
+                Groups(rpt, index + 1, part, isList)
+                If g.GroupFooter IsNot Nothing Then Process(g.GroupFooter, groupData)
+            Next
         End Sub
 
         Private Sub Sections(Of T As ReportSectionBase)(rpt As Report, data As Object)
@@ -228,7 +251,7 @@ Namespace Telerik.Reporting.Processing
 
         ''' <summary>Reads Fields.A.B from the data object, names matched without regard to case.</summary>
         Private Shared Function Read(data As Object, path As String) As Object
-            Dim value = data
+            Dim value = If(TypeOf data Is GroupData, DirectCast(data, GroupData).FirstOrDefault(), data)
             For Each name In path.Split("."c).Skip(1)
                 If value Is Nothing Then Return Nothing
                 Dim prop = value.GetType().GetProperties().FirstOrDefault(Function(p) p.GetIndexParameters().Length = 0 AndAlso

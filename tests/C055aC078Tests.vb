@@ -61,10 +61,10 @@ Public Class C055aC078Tests
 
         Assert.All(dados, Sub(x) Assert.Equal(3.0, x.TotalPag))
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
-        Assert.Equal({"2016"}, Lines(text, "txtAno1"))
-        Assert.Equal({"2019"}, Lines(text, "txtObAno4"))
-        Assert.Equal({"01 Pessoal"}, Lines(text, "TextBox196"))
-        Assert.Equal({"10.50"}, Lines(text, "TextBox197").Select(AddressOf Num))
+        Assert.Equal({"2016"}, Lines(text, "txtAno1").Distinct())
+        Assert.Equal({"2019"}, Lines(text, "txtObAno4").Distinct())
+        Assert.Equal({"01 Pessoal", "02 Bens"}, Lines(text, "TextBox196"))
+        Assert.Equal({"10.50", "20.25"}, Lines(text, "TextBox197").Select(AddressOf Num))
         Assert.Equal({"Unidade monetária: Euro"}, Lines(text, "TextBox42"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
@@ -212,7 +212,7 @@ Public Class C055aC078Tests
         Dim segunda = LinhaC060a("b", 1, 1)
         segunda.AnoInicial = 2030
         Dim text = Render.Text(New C060a(New List(Of C060a.Formula) From {primeira, segunda}))
-        Assert.Equal({"2016"}, Lines(text, "txtAno1"))
+        Assert.Equal({"2016"}, Lines(text, "txtAno1").Distinct())
     End Sub
 
     <Fact>
