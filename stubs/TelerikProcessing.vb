@@ -35,7 +35,7 @@ Namespace Telerik.Reporting.Processing
     End Class
 
     Friend Class TextWriter
-        Private Shared ReadOnly FieldPath As New Regex("\bFields(\.[A-Za-z_][A-Za-z0-9_]*)+", RegexOptions.IgnoreCase)
+        Private Shared ReadOnly FieldPath As New Regex("\bFields(\.[\p{L}_][\p{L}\p{Nd}_]*)+", RegexOptions.IgnoreCase)
         Private Shared ReadOnly Embedded As New Regex("\{([^{}]*)\}")
         Public ReadOnly Text As New StringBuilder
 
