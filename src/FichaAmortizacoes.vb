@@ -1238,7 +1238,7 @@ Partial Public Class FichaAmortizacoes
         Me.TextBox30.Style.BorderWidth.Right = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox30.Style.BorderWidth.Top = Telerik.Reporting.Drawing.Unit.Point(0.5R)
         Me.TextBox30.StyleName = ""
-        Me.TextBox30.Value = "=TipoVariacao"
+        Me.TextBox30.Value = "=Fields.TipoVariacao"
         '
         'TxtValor
         '

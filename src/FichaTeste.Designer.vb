@@ -34,6 +34,5 @@ Partial Public Class FichaTeste
         Property DESCRICAO_Referencia4Medidas As String = Nothing 'unidades
         Property DESCRICAO_Comprimento As String = Nothing 'unidades
 
-        Property OBSERVACOESESPECIAIS_fotografia As Byte()
     End Class
 End Class
