@@ -85,7 +85,7 @@ Partial Public Class Relatorio
         Me.TextBox157.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2.0R)
         Me.TextBox157.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox157.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox157.Value = "= Format(""{0:0.00}"",Fields.SomaP)"
+        Me.TextBox157.Value = "= Format(""{0:0.00}"",Fields.SomaH)"
         Me.TextBox158.Docking = Telerik.Reporting.DockingStyle.Right
         Me.TextBox158.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(2.1002011299133301R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox158.Name = "TextBox158"

@@ -522,7 +522,7 @@ Partial Public Class Relatorio
         '
         'ObjectDataSource1
         '
-        Me.ObjectDataSource1.DataSource = GetType(Relatorios.Contabilidade.Formula)
+        Me.ObjectDataSource1.DataSource = GetType(Relatorios.Contabilidade.POCE01.Formula)
         Me.ObjectDataSource1.Name = "ObjectDataSource1"
         '
         'PageFooterSection1
