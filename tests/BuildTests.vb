@@ -17,7 +17,7 @@ Public Class BuildTests
         Assert.Equal({"Telf: 210 000 000"}, Lines(text, "txtTelfEscola"))
         Assert.Equal({"Diário"}, Lines(text, "TextBox332"))
         Assert.Equal({"Senhas", "Papel"}, Lines(text, "TextBox2"))
-        Assert.Equal({"10.25", "20.25"}, Lines(text, "TextBox4").Select(Function(s) s.Replace(",", ".")))
+        Assert.Equal({"10.25", "20.25"}, Lines(text, "TextBox4").Select(AddressOf Dot))
         Assert.Contains("30", Lines(text, "TextBox31")(0))
         Assert.DoesNotContain("#ERROR", text)
     End Sub

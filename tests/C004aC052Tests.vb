@@ -3,11 +3,6 @@ Imports Xunit
 
 Public Class C004aC052Tests
 
-    ''' <summary>A number as printed, whatever the decimal separator the culture gives.</summary>
-    Private Shared Function N(text As String()) As String()
-        Return text.Select(Function(s) s.Replace(",", ".")).ToArray()
-    End Function
-
     Private Shared Function Assinaturas() As C004.Formula
         Return New C004.Formula With {.Responsavel = "Ana", .ConselheiroAdministracao = "Rui", .Localidade = "Vila",
             .OresponsavelEmDia = "3", .OresponsavelEmMes = "março", .OresponsavelEmAno = "2026"}
@@ -31,8 +26,8 @@ Public Class C004aC052Tests
         Assert.Equal({"Documento do RDF"}, Lines(text, "TextBox332"))
         Assert.Equal({"14 / 2026"}, Lines(text, "TextBox26"))
         Assert.Equal({"Papel", "Tinta"}, Lines(text, "TextBox4"))
-        Assert.Equal({"5.00", "10.00"}, N(Lines(text, "TextBox36")))
-        Assert.Equal({"18.45"}, N(Lines(text, "TextBox56")))
+        Assert.Equal({"5.00", "10.00"}, Lines(text, "TextBox36").Select(AddressOf Dot).ToArray())
+        Assert.Equal({"18.45"}, Lines(text, "TextBox56").Select(AddressOf Dot).ToArray())
         Assert.Equal({"Em Vila, 3 de março de 2026"}, Lines(text, "TextBox547"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
@@ -114,8 +109,8 @@ Public Class C004aC052Tests
 
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Contains("gerência de 2025, que findou em 31 de dezembro", Lines(text, "TextBox10")(0))
-        Assert.Equal({"10.50"}, N(Lines(text, "TextBox11")))
-        Assert.Equal({"89.50"}, N(Lines(text, "TextBox1")))
+        Assert.Equal({"10.50"}, Lines(text, "TextBox11").Select(AddressOf Dot).ToArray())
+        Assert.Equal({"89.50"}, Lines(text, "TextBox1").Select(AddressOf Dot).ToArray())
         Assert.Equal({"ANO DE 2026"}, Lines(text, "TextBox13"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
@@ -133,7 +128,7 @@ Public Class C004aC052Tests
 
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"Propinas", "Refeições"}, Lines(text, "TextBox19"))
-        Assert.Equal({"30.75"}, N(Lines(text, "TextBox3")))
+        Assert.Equal({"30.75"}, Lines(text, "TextBox3").Select(AddressOf Dot).ToArray())
         Assert.DoesNotContain("#ERROR", text)
     End Sub
 
@@ -151,9 +146,9 @@ Public Class C004aC052Tests
         Assert.Equal({"Gerência de 2026"}, Lines(text, "TextBox8"))
         Assert.Equal({"IRS"}, Lines(text, "TextBox2"))
         Assert.Equal({"G1", "G2"}, Lines(text, "TextBox19"))
-        Assert.Equal({"30.00"}, N(Lines(text, "TextBox3")))
-        Assert.Equal({"2.00"}, N(Lines(text, "TextBox46")))
-        Assert.Equal({"33.50"}, N(Lines(text, "TextBox47")))
+        Assert.Equal({"30.00"}, Lines(text, "TextBox3").Select(AddressOf Dot).ToArray())
+        Assert.Equal({"2.00"}, Lines(text, "TextBox46").Select(AddressOf Dot).ToArray())
+        Assert.Equal({"33.50"}, Lines(text, "TextBox47").Select(AddressOf Dot).ToArray())
         Assert.DoesNotContain("#ERROR", text)
     End Sub
 
@@ -169,8 +164,8 @@ Public Class C004aC052Tests
 
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"Equipamento", "Cobranças"}, Lines(text, "TextBox85"))
-        Assert.Equal({"150.00"}, N(Lines(text, "TextBox81")))
-        Assert.Equal({"165.00"}, N(Lines(text, "TextBox84")))
+        Assert.Equal({"150.00"}, Lines(text, "TextBox81").Select(AddressOf Dot).ToArray())
+        Assert.Equal({"165.00"}, Lines(text, "TextBox84").Select(AddressOf Dot).ToArray())
         Assert.DoesNotContain("#ERROR", text)
     End Sub
 
@@ -186,7 +181,7 @@ Public Class C004aC052Tests
 
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"02.01.02", "02.01"}, Lines(text, "TextBox2"))
-        Assert.Equal({"38.00", "38.00"}, N(Lines(text, "TextBox31")))
+        Assert.Equal({"38.00", "38.00"}, Lines(text, "TextBox31").Select(AddressOf Dot).ToArray())
         Assert.DoesNotContain("#ERROR", text)
     End Sub
 

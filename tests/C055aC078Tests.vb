@@ -3,9 +3,6 @@ Imports Xunit
 
 Public Class C055aC078Tests
 
-    Private Shared Function Num(s As String) As String
-        Return s.Replace(",", ".")
-    End Function
 
     Private Shared Function LinhaC060a(classif As String, numPag As Double, valor As Double) As C060a.Formula
         Return New C060a.Formula With {.ClassifDetalhada = classif, .NumPag = numPag, .AnoInicial = 2015,
@@ -30,7 +27,7 @@ Public Class C055aC078Tests
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"Agrupamento X"}, Lines(text, "TextBox39"))
         Assert.Equal({"CB-7"}, Lines(text, "TextBox42"))
-        Assert.Equal({"730.25"}, Lines(text, "TextBox38").Select(AddressOf Num))
+        Assert.Equal({"730.25"}, Lines(text, "TextBox38").Select(AddressOf Dot))
         Assert.Equal({"02.01"}, Lines(text, "TextBox46"))
         Assert.Equal({"Vila, 3 de março de 2026"}, Lines(text, "TextBox49"))
         Assert.DoesNotContain("#ERROR", text)
@@ -64,7 +61,7 @@ Public Class C055aC078Tests
         Assert.Equal({"2016"}, Lines(text, "txtAno1").Distinct())
         Assert.Equal({"2019"}, Lines(text, "txtObAno4").Distinct())
         Assert.Equal({"01 Pessoal", "02 Bens"}, Lines(text, "TextBox196"))
-        Assert.Equal({"10.50", "20.25"}, Lines(text, "TextBox197").Select(AddressOf Num))
+        Assert.Equal({"10.50", "20.25"}, Lines(text, "TextBox197").Select(AddressOf Dot))
         Assert.Equal({"Unidade monetária: Euro"}, Lines(text, "TextBox42"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
@@ -78,9 +75,9 @@ Public Class C055aC078Tests
         Assert.All(dados, Sub(x) Assert.Equal(2.0, x.TotalPag))
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"01 Pessoal", "02 Bens"}, Lines(text, "TextBox196"))
-        Assert.Equal({"11.50", "21.25"}, Lines(text, "TextBox15").Select(AddressOf Num))
-        Assert.Equal({"12.50", "22.25"}, Lines(text, "TextBox20").Select(AddressOf Num))
-        Assert.Equal({"99.50"}, Lines(text, "TextBox166").Select(AddressOf Num))
+        Assert.Equal({"11.50", "21.25"}, Lines(text, "TextBox15").Select(AddressOf Dot))
+        Assert.Equal({"12.50", "22.25"}, Lines(text, "TextBox20").Select(AddressOf Dot))
+        Assert.Equal({"99.50"}, Lines(text, "TextBox166").Select(AddressOf Dot))
         Assert.Equal({"Unidade monetária: Euro"}, Lines(text, "TextBox42"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
@@ -141,7 +138,7 @@ Public Class C055aC078Tests
         Assert.Equal({"Email: e@escola.pt"}, Lines(text, "txtEmailEscola"))
         Assert.Equal({"Contratação administrativa – situação dos contratos"}, Lines(text, "TextBox349"))
         Assert.Equal({"Construções Silva", "Papelaria"}, Lines(text, "TextBox22"))
-        Assert.Equal({"200.50", "80.00"}, Lines(text, "TextBox39").Select(AddressOf Num))
+        Assert.Equal({"200.50", "80.00"}, Lines(text, "TextBox39").Select(AddressOf Dot))
         Assert.Equal({"7,00", "8,00"}, Lines(text, "TextBox98"))
         Assert.Equal({"Empreitada", "Aquisição"}, Lines(text, "TextBox16"))
         Assert.Equal({"Ana"}, Lines(text, "TextBox545"))

@@ -3,9 +3,6 @@ Imports Xunit
 
 Public Class FichasPOCE01Tests
 
-    Private Shared Function Dot(s As String) As String
-        Return s.Replace(",", ".")
-    End Function
 
     Private Shared Function BemF4(codigo As String, bruto As Double, acrescimos As Double, final As Double) As RelatorioMapaBensInventariados_F4.Dados.Bem
         Return New RelatorioMapaBensInventariados_F4.Dados.Bem With {.classificacaoGeral_codigo = codigo, .classificacaoGeral_designacaoBem = "Bem " & codigo,

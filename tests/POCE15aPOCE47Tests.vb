@@ -3,9 +3,6 @@ Imports Xunit
 
 Public Class POCE15aPOCE47Tests
 
-    Private Shared Function N(s As String) As String
-        Return s.Replace(",", ".")
-    End Function
 
     ' ---- Reports: one job each ----
 
@@ -20,8 +17,8 @@ Public Class POCE15aPOCE47Tests
         Dim text = Render.Text(rpt)
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"2421", "2422"}, Lines(text, "TextBox2"))
-        Assert.Equal({"300.50"}, Lines(text, "TextBox40").Select(AddressOf N))
-        Assert.Equal({"11.00"}, Lines(text, "TextBox41").Select(AddressOf N))
+        Assert.Equal({"300.50"}, Lines(text, "TextBox40").Select(AddressOf Dot))
+        Assert.Equal({"11.00"}, Lines(text, "TextBox41").Select(AddressOf Dot))
         Assert.Equal({"Em Lisboa"}, Lines(text, "TextBox547"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
@@ -97,8 +94,8 @@ Public Class POCE15aPOCE47Tests
         Dim text = Render.Text(rpt)
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"Estradas", "Pontes"}, Lines(text, "TextBox12"))
-        Assert.Equal({"150.00"}, Lines(text, "TextBox7").Select(AddressOf N))
-        Assert.Equal({"15.00"}, Lines(text, "TextBox43").Select(AddressOf N))
+        Assert.Equal({"150.00"}, Lines(text, "TextBox7").Select(AddressOf Dot))
+        Assert.Equal({"15.00"}, Lines(text, "TextBox43").Select(AddressOf Dot))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
 
@@ -122,8 +119,8 @@ Public Class POCE15aPOCE47Tests
         Assert.Equal({"Descrição"}, Lines(text, "txt_Ano_Tabela1"))
         Assert.Equal({"Anterior"}, Lines(text, "txt_Mes1_Tabela1"))
         Assert.Equal({"Ensino", "ASE"}, Lines(text, "TextBox2"))
-        Assert.Equal({"1.00"}, Lines(text, "TextBox44").Select(AddressOf N))
-        Assert.Equal({"12.00"}, Lines(text, "TextBox60").Select(AddressOf N))
+        Assert.Equal({"1.00"}, Lines(text, "TextBox44").Select(AddressOf Dot))
+        Assert.Equal({"12.00"}, Lines(text, "TextBox60").Select(AddressOf Dot))
         Assert.Empty(Lines(text, "TextBox4"))
         Assert.DoesNotContain("#ERROR", text)
     End Sub

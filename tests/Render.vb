@@ -15,6 +15,11 @@ Module Render
             Where(Function(l) l.StartsWith(name & ": ")).Select(Function(l) l.Substring(name.Length + 2).TrimEnd(ChrW(13))).ToArray()
     End Function
 
+    ''' <summary>A number as printed, with "." for the decimal separator whatever the culture gives.</summary>
+    Function Dot(text As String) As String
+        Return text.Replace(",", ".")
+    End Function
+
     Sub SetEscola()
         DadosComuns.Escola = New MyCache.Escola With {.Nome = "Escola de Teste", .Telefone = "210 000 000",
             .Morada = "Rua A", .Fax = "210 000 001", .Email = "e@escola.pt"}
