@@ -3,10 +3,6 @@ Imports Xunit
 
 Public Class C080aC108Tests
 
-    Private Shared Function N2(v As Double) As String
-        Return String.Format("{0:N2}", v)
-    End Function
-
     Private Shared Sub AssertHeader(text As String, nomeRelatorio As String)
         Assert.Equal({"Escola de Teste"}, Lines(text, "txtNomeEscola"))
         Assert.Equal({"Telf: 210 000 000"}, Lines(text, "txtTelfEscola"))

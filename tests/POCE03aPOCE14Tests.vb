@@ -3,10 +3,6 @@ Imports Xunit
 
 Public Class POCE03aPOCE14Tests
 
-    Private Shared Function N2(value As Double) As String
-        Return String.Format("{0:N2}", value)
-    End Function
-
 #Region "Jobs"
 
     Private Shared Function POCE03Dados() As POCE03.Formula

@@ -20,6 +20,11 @@ Module Render
         Return text.Replace(",", ".")
     End Function
 
+    ''' <summary>A value as a report's "{0:N2}" format prints it in this culture.</summary>
+    Function N2(value As Double) As String
+        Return String.Format("{0:N2}", value)
+    End Function
+
     Sub SetEscola()
         DadosComuns.Escola = New MyCache.Escola With {.Nome = "Escola de Teste", .Telefone = "210 000 000",
             .Morada = "Rua A", .Fax = "210 000 001", .Email = "e@escola.pt"}
