@@ -1593,7 +1593,7 @@ Partial Public Class FichaAmortizacoes
         '
         'Panel6
         '
-        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.Equal, "= PageCount"))
+        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.LessThan, "= PageCount"))
         formattingRule1.Style.Visible = False
         Me.Panel6.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
         Me.Panel6.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox67, Me.txt_VT1, Me.txt_VT2, Me.txt_VT3, Me.txt_VT4, Me.txt_VT5, Me.txt_VT6, Me.txt_VT7, Me.txt_VT8, Me.txt_VT9, Me.txt_VT10})

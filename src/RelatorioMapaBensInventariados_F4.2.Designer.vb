@@ -511,7 +511,7 @@ Partial Class RelatorioMapaBensInventariados_F4
         '
         'TxtTotal
         '
-        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.Equal, "= PageCount"))
+        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.LessThan, "= PageCount"))
         FormattingRule1.Style.Visible = False
         Me.TxtTotal.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TxtTotal.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0R), Telerik.Reporting.Drawing.Unit.Cm(0R))
@@ -529,7 +529,7 @@ Partial Class RelatorioMapaBensInventariados_F4
         'TXT_VT1
         '
         Me.TXT_VT1.CanGrow = False
-        FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.Equal, "= PageCount"))
+        FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.LessThan, "= PageCount"))
         FormattingRule2.Style.Visible = False
         Me.TXT_VT1.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule2})
         Me.TXT_VT1.Format = "{0:N1}"
@@ -867,7 +867,7 @@ Partial Class RelatorioMapaBensInventariados_F4
         Me.txt_EntidadeAfetataria.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txt_EntidadeAfetataria.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.txt_EntidadeAfetataria.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txt_EntidadeAfetataria.Value = " "
+        Me.txt_EntidadeAfetataria.Value = "= Fields.EntidadeAfetataria"
         '
         'TextBox9
         '

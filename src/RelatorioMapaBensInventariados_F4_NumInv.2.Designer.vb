@@ -874,7 +874,7 @@ Partial Public Class RelatorioMapaBensInventariados_F4_NumInv
         Me.txt_EntidadeAfetataria.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.txt_EntidadeAfetataria.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.txt_EntidadeAfetataria.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.txt_EntidadeAfetataria.Value = " "
+        Me.txt_EntidadeAfetataria.Value = "= Fields.EntidadeAfetataria"
         '
         'TextBox9
         '

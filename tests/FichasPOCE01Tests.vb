@@ -14,12 +14,13 @@ Public Class FichasPOCE01Tests
     <Fact>
     Sub F4_MostraCabecalhoBensETotais()
         SetEscola()
-        Dim d As New RelatorioMapaBensInventariados_F4.Dados With {.Ministerio = "Ministério da Educação", .Servico = "Agrupamento A", .Ano = "2025", .ClassificacaoOrganica = "123456789"}
+        Dim d As New RelatorioMapaBensInventariados_F4.Dados With {.Ministerio = "Ministério da Educação", .Servico = "Agrupamento A", .EntidadeAfetataria = "EB A", .Ano = "2025", .ClassificacaoOrganica = "123456789"}
         d.Bens.Add(BemF4("2.3.1", 1200.5, 100, 1300.5))
         d.Bens.Add(BemF4("2.4.2", 300.25, 50, 350.25))
         Dim text = Render.Text(New RelatorioMapaBensInventariados_F4(d))
 
         Assert.Equal({"Ministério da Educação"}, Lines(text, "txt_Ministerio"))
+        Assert.Equal({"EB A"}, Lines(text, "txt_EntidadeAfetataria"))
         Assert.Equal({"2025"}, Lines(text, "txt_ano"))
         Assert.Equal({"1"}, Lines(text, "txt_CO_OE_1"))
         Assert.Equal({"9"}, Lines(text, "txt_CO_OE_9"))
@@ -33,12 +34,13 @@ Public Class FichasPOCE01Tests
     <Fact>
     Sub F4NumInv_MostraNumeroDeInventarioETotais()
         SetEscola()
-        Dim d As New RelatorioMapaBensInventariados_F4_NumInv.Dados With {.Ministerio = "ME", .Servico = "Agrupamento A", .Ano = "2025", .ClassificacaoOrganica = "987654321"}
+        Dim d As New RelatorioMapaBensInventariados_F4_NumInv.Dados With {.Ministerio = "ME", .Servico = "Agrupamento A", .EntidadeAfetataria = "EB B", .Ano = "2025", .ClassificacaoOrganica = "987654321"}
         d.Bens.Add(New RelatorioMapaBensInventariados_F4_NumInv.Dados.Bem With {.NumInventario = "INV-1", .classificacaoGeral_designacaoBem = "Mesa", .patrimonioInicial_liquido = 10.5, .DiminuicoesPatrimoniais_total = 2})
         d.Bens.Add(New RelatorioMapaBensInventariados_F4_NumInv.Dados.Bem With {.NumInventario = "INV-2", .classificacaoGeral_designacaoBem = "Cadeira", .patrimonioInicial_liquido = 4.25, .DiminuicoesPatrimoniais_total = 3})
         Dim text = Render.Text(New RelatorioMapaBensInventariados_F4_NumInv(d))
 
         Assert.Equal({"INV-1", "INV-2"}, Lines(text, "TextBox17"))
+        Assert.Equal({"EB B"}, Lines(text, "txt_EntidadeAfetataria"))
         Assert.Equal({"Mesa", "Cadeira"}, Lines(text, "TextBox35"))
         Assert.Equal({"9"}, Lines(text, "txt_CO_OE_1"))
         Assert.Contains("14.75", Dot(Lines(text, "txt_VT2")(0)))
