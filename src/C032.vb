@@ -22,7 +22,7 @@ Partial Public Class C032
         Public Property Valor As String
         Public Property Escola As String
         Public Property Ano As String
-        Public Property LstDados As List(Of Linhas)
+        Public Property LstDados As New List(Of Linhas)
         ' The footer's total: the report reads this Formula, not the rows, so Coluna is summed here.
         Public ReadOnly Property TotalColuna As Double
             Get

@@ -130,6 +130,13 @@ Public Class C004aC052Tests
         Assert.Equal({"Propinas", "Refeições"}, Lines(text, "TextBox19"))
         Assert.Equal({"30.75"}, Lines(text, "TextBox3").Select(AddressOf Dot).ToArray())
         Assert.DoesNotContain("#ERROR", text)
+
+        ' Handed a Formula with no rows, it renders with an empty list and a zero total.
+        Dim semLinhas As New C032
+        semLinhas.SetToReport(New C032.Formula With {.Escola = "Escola de Teste"})
+        Dim vazio = Render.Text(semLinhas)
+        Assert.Empty(Lines(vazio, "TextBox19"))
+        Assert.Equal({"0.00"}, Lines(vazio, "TextBox3").Select(AddressOf Dot).ToArray())
     End Sub
 
     <Fact>
