@@ -12,6 +12,7 @@ Imports Telerik.Reporting
 Module Program
 
     Function Main(args As String()) As Integer
+        Console.OutputEncoding = New UTF8Encoding(False)
         If args.Length <> 2 Then
             Console.Error.WriteLine("Uso: Exemplo.exe <Classe> <dados.json>")
             Return 2
@@ -28,7 +29,7 @@ Module Program
         If GetType(Report).IsAssignableFrom(type) Then
             Console.Write(Render(Build(type, dados)))
         Else
-            Dim item = dados.ToObject(type)
+            Dim item = Fill(dados, type)
             Console.Write(Describe("", item))
         End If
         Return 0
@@ -52,13 +53,36 @@ Module Program
         Dim setter = type.GetMethod("SetToReport")
         If setter IsNot Nothing Then
             Dim rpt = DirectCast(Activator.CreateInstance(type), Report)
-            setter.Invoke(rpt, {dados.ToObject(setter.GetParameters()(0).ParameterType)})
+            setter.Invoke(rpt, {Fill(dados, setter.GetParameters()(0).ParameterType)})
             Return rpt
         End If
-        Dim ctor = type.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length).First()
+        Dim ctors = type.GetConstructors().OrderByDescending(Function(c) c.GetParameters().Length)
+        ' A JSON array goes to the constructor that takes a list.
+        Dim ctor = If(dados.Type = JTokenType.Array, ctors.First(Function(c) c.GetParameters().Length = 1 AndAlso GetType(IList).IsAssignableFrom(c.GetParameters()(0).ParameterType)), ctors.First())
         Dim params = ctor.GetParameters()
-        Dim values = params.Select(Function(p) If(params.Length = 1, dados, dados(p.Name)).ToObject(p.ParameterType)).ToArray()
+        Dim values = params.Select(Function(p) Fill(If(params.Length = 1, dados, dados(p.Name)), p.ParameterType)).ToArray()
         Return DirectCast(ctor.Invoke(values), Report)
+    End Function
+
+    ''' <summary>The data read from JSON; a list row that takes its values through a public
+    ''' SetValor(String, Double) is then given each name/value pair of its "Valores" object.</summary>
+    Function Fill(json As JToken, type As Type) As Object
+        Dim item = json.ToObject(type)
+        If TypeOf json IsNot JObject Then Return item
+        For Each p In type.GetProperties().Where(Function(x) GetType(IList).IsAssignableFrom(x.PropertyType))
+            Dim rows = DirectCast(p.GetValue(item), IList)
+            Dim jsonRows = TryCast(DirectCast(json, JObject).GetValue(p.Name, StringComparison.OrdinalIgnoreCase), JArray)
+            If rows Is Nothing OrElse jsonRows Is Nothing Then Continue For
+            For i = 0 To Math.Min(rows.Count, jsonRows.Count) - 1
+                Dim setValor = rows(i)?.GetType().GetMethod("SetValor", {GetType(String), GetType(Double)})
+                Dim valores = TryCast(TryCast(jsonRows(i), JObject)?("Valores"), JObject)
+                If setValor Is Nothing OrElse valores Is Nothing Then Continue For
+                For Each pair In valores.Properties()
+                    setValor.Invoke(rows(i), {pair.Name, pair.Value.ToObject(Of Double)()})
+                Next
+            Next
+        Next
+        Return item
     End Function
 
     Function Render(rpt As Report) As String
@@ -74,7 +98,11 @@ Module Program
             If TypeOf value Is IEnumerable AndAlso TypeOf value IsNot String Then
                 Dim i = 0
                 For Each row In DirectCast(value, IEnumerable)
-                    text.Append(Describe(prefix & p.Name & "[" & i & "].", row))
+                    If TypeOf row Is String OrElse TypeOf row Is Decimal OrElse (row IsNot Nothing AndAlso row.GetType().IsPrimitive) Then
+                        text.AppendLine(prefix & p.Name & "[" & i & "]: " & Convert.ToString(row))
+                    Else
+                        text.Append(Describe(prefix & p.Name & "[" & i & "].", row))
+                    End If
                     i += 1
                 Next
             Else
