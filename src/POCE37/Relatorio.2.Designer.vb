@@ -9,6 +9,22 @@ Partial Public Class Relatorio
         Dim Group3 As New Telerik.Reporting.Group()
         Dim Group4 As New Telerik.Reporting.Group()
         Dim Group5 As New Telerik.Reporting.Group()
+        Dim FormattingRule1 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule2 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule3 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule4 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule5 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule6 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule7 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule8 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule9 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule10 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule11 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule12 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule13 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule14 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule15 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
+        Dim FormattingRule16 As Telerik.Reporting.Drawing.FormattingRule = New Telerik.Reporting.Drawing.FormattingRule()
         Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection()
         Me.pbLogoEsquerda = New Telerik.Reporting.PictureBox()
         Me.txtNomeEscola = New Telerik.Reporting.TextBox()
@@ -717,6 +733,9 @@ Partial Public Class Relatorio
         '
         'TextBox6
         '
+        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= Fields.FormatacaoCampoAtividade_AlinhamentoAdireita", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.TextBox6.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(11.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox6.Value = "= Fields.Atividade"
@@ -729,6 +748,9 @@ Partial Public Class Relatorio
         '
         'TextBox64
         '
+        FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule2.Style.Visible = False
+        Me.TextBox64.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule2})
         Me.TextBox64.Name = "TextBox64"
         Me.TextBox64.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox64.Value = "= Fields.MesAnterior_valor"
@@ -742,6 +764,9 @@ Partial Public Class Relatorio
         '
         'TextBox71
         '
+        FormattingRule3.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesAtual_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule3.Style.Visible = False
+        Me.TextBox71.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule3})
         Me.TextBox71.Name = "TextBox71"
         Me.TextBox71.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox71.Value = "= Fields.MesAtual_valor"
@@ -813,6 +838,9 @@ Partial Public Class Relatorio
         '
         'TextBox4
         '
+        FormattingRule4.Filters.Add(New Telerik.Reporting.Filter("= Fields.FormatacaoCampoAtividade_AlinhamentoAdireita", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.TextBox4.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule4})
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox4.Value = "= Fields.Atividade"
@@ -825,6 +853,9 @@ Partial Public Class Relatorio
         '
         'TextBox8
         '
+        FormattingRule5.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesAtual_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule5.Style.Visible = False
+        Me.TextBox8.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule5})
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox8.Value = "= Fields.MesAtual_valor"
@@ -838,6 +869,9 @@ Partial Public Class Relatorio
         '
         'TextBox10
         '
+        FormattingRule6.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesSeguinte_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule6.Style.Visible = False
+        Me.TextBox10.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule6})
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox10.Value = "= Fields.MesSeguinte_valor"
@@ -851,6 +885,9 @@ Partial Public Class Relatorio
         '
         'TextBox61
         '
+        FormattingRule7.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesDepoisDoSeguinte_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule7.Style.Visible = False
+        Me.TextBox61.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule7})
         Me.TextBox61.Name = "TextBox61"
         Me.TextBox61.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox61.Value = "= Fields.MesDepoisDoSeguinte_valor"
@@ -927,6 +964,9 @@ Partial Public Class Relatorio
         '
         'TextBox2
         '
+        FormattingRule8.Filters.Add(New Telerik.Reporting.Filter("= Fields.FormatacaoCampoAtividade_AlinhamentoAdireita", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule8.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.TextBox2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule8})
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(7R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox2.Value = "= Fields.Atividade"
@@ -939,6 +979,9 @@ Partial Public Class Relatorio
         '
         'txt_dadosMes1
         '
+        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule9.Style.Visible = False
+        Me.txt_dadosMes1.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule9})
         Me.txt_dadosMes1.Name = "txt_dadosMes1"
         Me.txt_dadosMes1.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txt_dadosMes1.Value = "= Fields.MesAnterior_valor"
@@ -952,6 +995,9 @@ Partial Public Class Relatorio
         '
         'txt_dadosMes2
         '
+        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesAtual_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule10.Style.Visible = False
+        Me.txt_dadosMes2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule10})
         Me.txt_dadosMes2.Name = "txt_dadosMes2"
         Me.txt_dadosMes2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txt_dadosMes2.Value = "= Fields.MesAtual_valor"
@@ -965,6 +1011,9 @@ Partial Public Class Relatorio
         '
         'txt_dadosMes3
         '
+        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesSeguinte_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule11.Style.Visible = False
+        Me.txt_dadosMes3.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule11})
         Me.txt_dadosMes3.Name = "txt_dadosMes3"
         Me.txt_dadosMes3.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txt_dadosMes3.Value = "= Fields.MesSeguinte_valor"
@@ -978,6 +1027,9 @@ Partial Public Class Relatorio
         '
         'txt_dadosMes4
         '
+        FormattingRule12.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesDepoisDoSeguinte_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule12.Style.Visible = False
+        Me.txt_dadosMes4.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule12})
         Me.txt_dadosMes4.Name = "txt_dadosMes4"
         Me.txt_dadosMes4.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.4R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.txt_dadosMes4.Value = "= Fields.MesDepoisDoSeguinte_valor"
@@ -1054,6 +1106,9 @@ Partial Public Class Relatorio
         '
         'TextBox63
         '
+        FormattingRule13.Filters.Add(New Telerik.Reporting.Filter("= Fields.FormatacaoCampoAtividade_AlinhamentoAdireita", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule13.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
+        Me.TextBox63.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule13})
         Me.TextBox63.Name = "TextBox63"
         Me.TextBox63.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(9R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox63.Value = "= Fields.Atividade"
@@ -1066,6 +1121,9 @@ Partial Public Class Relatorio
         '
         'TextBox65
         '
+        FormattingRule14.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule14.Style.Visible = False
+        Me.TextBox65.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule14})
         Me.TextBox65.Name = "TextBox65"
         Me.TextBox65.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox65.Value = "= Fields.MesAnterior_valor"
@@ -1079,6 +1137,9 @@ Partial Public Class Relatorio
         '
         'TextBox67
         '
+        FormattingRule15.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesAtual_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule15.Style.Visible = False
+        Me.TextBox67.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule15})
         Me.TextBox67.Name = "TextBox67"
         Me.TextBox67.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox67.Value = "= Fields.MesAtual_valor"
@@ -1092,6 +1153,9 @@ Partial Public Class Relatorio
         '
         'TextBox68
         '
+        FormattingRule16.Filters.Add(New Telerik.Reporting.Filter("= Fields.EsconderMesAnterior_valorMesSeguinte_valor", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule16.Style.Visible = False
+        Me.TextBox68.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule16})
         Me.TextBox68.Name = "TextBox68"
         Me.TextBox68.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.5R), Telerik.Reporting.Drawing.Unit.Cm(0.5R))
         Me.TextBox68.Value = "= Fields.MesSeguinte_valor"
