@@ -376,7 +376,7 @@ Partial Class C082
         '
         'TextBox2
         '
-        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("Fields.RubricaNegrito", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= Fields.RubricaNegrito", Telerik.Reporting.FilterOperator.Equal, "True"))
         FormattingRule1.Style.Font.Bold = True
         Me.TextBox2.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule1})
         Me.TextBox2.Name = "TextBox2"
