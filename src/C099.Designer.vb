@@ -538,7 +538,7 @@ Partial Class C099
         '
         'TextBox2
         '
-        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("Fields.Negrito", Telerik.Reporting.FilterOperator.Equal, "True"))
+        FormattingRule1.Filters.Add(New Telerik.Reporting.Filter("= Fields.Negrito", Telerik.Reporting.FilterOperator.Equal, "True"))
         FormattingRule1.Style.Font.Bold = True
         FormattingRule2.Filters.Add(New Telerik.Reporting.Filter("= Fields.AlinhadoDireita", Telerik.Reporting.FilterOperator.Equal, "True"))
         FormattingRule2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
