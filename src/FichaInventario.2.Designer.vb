@@ -766,7 +766,7 @@ Partial Class FichaInventario
         Me.TextBox43.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(5.0R)
         Me.TextBox43.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox43.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox43.Value = "IDENTIFICAÇÃO DOS BENS    a)"
+        Me.TextBox43.Value = "AQUISIÇÃO    b)"
         '
         'TextBox44
         '
@@ -1575,7 +1575,7 @@ Partial Class FichaInventario
         '
         'Panel4
         '
-        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.GreaterThan, "= PageCount"))
+        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= PageNumber", Telerik.Reporting.FilterOperator.LessThan, "= PageCount"))
         formattingRule1.Style.Visible = False
         Me.Panel4.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
         Me.Panel4.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox674, Me.TXT_VT1, Me.txt_000004, Me.TXT_VT4, Me.txt_00001, Me.txt_00003, Me.TXT_VT10, Me.TXT_VT6})
