@@ -171,6 +171,10 @@ Public Class FichasPOCE01Tests
         f.CorrigeDifMinimaAL_Passivo = True
         Assert.Equal(100D, f.TotalFundosPropriosPassivo_N)
         Assert.Equal(99.95, f.TotalFundosPropriosPassivo_N1)
+        ' A gap of two cents, which the Double subtraction makes a hair over 0.02, is corrected too.
+        f.ListaDados_13a11(0).Exercicios_N1_AL = 100.04
+        f.ListaDados_273a274(0).Exercicios_N1 = 20.02
+        Assert.Equal(100.04, f.TotalFundosPropriosPassivo_N1)
         ' The parts keep their own values.
         Assert.Equal(19.99D, f.TotalPassivo_N)
     End Sub

@@ -611,7 +611,7 @@ Public Class Formula
                 ' Example: assets 1000.00 and equity plus liabilities 999.99 gives a gap of 0.01,
                 ' so 1000.00 is returned. A gap of 0.05 is outside the tolerance, so the rounded
                 ' 999.95 is returned unchanged.
-                If Math.Abs(Total_AL - Total_Passivo) <= 0.02 Then
+                If Math.Round(Math.Abs(Total_AL - Total_Passivo), 2) <= 0.02 Then
                     'Apos debug, verifica-se uma diferença nos fundos e passivos, onde nos fundos está 0.01€ a menos em relação ao valor real e nos passivos está 0.01€ a mais em relação ao valor real. 
                     Total_Passivo = Total_AL
                 End If
