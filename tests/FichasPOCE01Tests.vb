@@ -121,6 +121,7 @@ Public Class FichasPOCE01Tests
         f.ListaDados_151a18.Add(New POCE01.Formula.DadosExercicios With {.Activo = "Títulos", .Exercicios_N_AB = 9, .Exercicios_N_AP = 7, .Exercicios_N_AL = 2})
         f.ListaDados_51a56.Add(New POCE01.Formula.DadosExercicios2 With {.Activo = "Património", .Exercicios_N = 90, .Exercicios_N1 = 80})
         f.ListaDados_29.Add(New POCE01.Formula.DadosExercicios2 With {.Activo = "Provisões", .Exercicios_N = 12.75, .Exercicios_N1 = 0})
+        f.ListaDados_271a272.Add(New POCE01.Formula.DadosExercicios With {.Activo = "Acréscimos", .Exercicios_N_AP = 5.5})
         Dim rpt As New POCE01.Relatorio
         rpt.SetToReport(f)
         Dim text = Render.Text(rpt)
@@ -134,6 +135,8 @@ Public Class FichasPOCE01Tests
         Assert.Contains(",7)", Lines(text, "TextBox139")(0))
         Assert.Contains("109.75", Dot(Lines(text, "TextBox176")(0)))
         Assert.Contains("102.75", Dot(Lines(text, "TextBox544")(0)))
+        ' Each value column of the 271a272 list shows its own field.
+        Assert.Contains("5.5)", Dot(Lines(text, "TextBox170")(0)))
         Assert.DoesNotContain("#ERROR", text)
     End Sub
 

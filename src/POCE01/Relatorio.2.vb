@@ -566,6 +566,7 @@ Partial Public Class Relatorio
         Me.TextBox170.Style.Padding.Left = Telerik.Reporting.Drawing.Unit.Point(0.0R)
         Me.TextBox170.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox170.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
+        Me.TextBox170.Value = "= Format(""{0:0.00}"",Fields.Exercicios_N_AP)"
         '
         'TextBox171
         '
