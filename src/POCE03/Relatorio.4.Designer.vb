@@ -359,7 +359,7 @@ Partial Public Class Relatorio
         '
         '_711_NaoTemValores
         '
-        _711_NaoTemValores.Filters.Add(New Telerik.Reporting.Filter("_711_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        _711_NaoTemValores.Filters.Add(New Telerik.Reporting.Filter("=Fields._711_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "=True"))
         _711_NaoTemValores.Style.Visible = False
         Me.Panel23.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {_711_NaoTemValores})
         Me.Panel23.Docking = Telerik.Reporting.DockingStyle.Top
@@ -466,7 +466,7 @@ Partial Public Class Relatorio
         '
         '_712_NaoTemValores
         '
-        _712_NaoTemValores.Filters.Add(New Telerik.Reporting.Filter("_712_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        _712_NaoTemValores.Filters.Add(New Telerik.Reporting.Filter("=Fields._712_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "=True"))
         _712_NaoTemValores.Style.Visible = False
         Me.Panel24.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {_712_NaoTemValores})
         Me.Panel24.Docking = Telerik.Reporting.DockingStyle.Top
