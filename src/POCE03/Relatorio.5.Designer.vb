@@ -233,7 +233,7 @@ Partial Public Class Relatorio
         Me.TextBox383.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Left
         Me.TextBox383.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox383.StyleName = ""
-        Me.TextBox383.Value = "Trabalhos para a próxima entidade..................................................................."
+        Me.TextBox383.Value = "Trabalhos para a própria entidade..................................................................."
         '
         'TextBox384
         '
