@@ -92,7 +92,7 @@ Partial Public Class Relatorio
         '
         'Panel30
         '
-        FormattingRule31.Filters.Add(New Telerik.Reporting.Filter("_742_743_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule31.Filters.Add(New Telerik.Reporting.Filter("= Fields._742_743_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule31.Style.Visible = False
         Me.Panel30.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule31})
         Me.Panel30.Docking = Telerik.Reporting.DockingStyle.Top
@@ -418,7 +418,7 @@ Partial Public Class Relatorio
         '
         'Panel33
         '
-        FormattingRule33.Filters.Add(New Telerik.Reporting.Filter("_78Proveitos_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule33.Filters.Add(New Telerik.Reporting.Filter("= Fields._78Proveitos_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule33.Style.Visible = False
         Me.Panel33.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule33})
         Me.Panel33.Docking = Telerik.Reporting.DockingStyle.Top
