@@ -121,8 +121,8 @@ Public Class POCE03aPOCE14Tests
         Assert.Equal(400.0, f.Total_Diferencas_DotacaoNaoComprometida)
         Assert.Equal(300.0, f.Total_Diferencas_Saldo)
         Assert.Equal(-100.0, f.Total_Diferencas_CompromissosPorPagar)
-        ' The per-line percentages (75 and 25) are added, not recomputed from the totals.
-        Assert.Equal(100.0, f.Total_GrauExecucaoOrcamentalDespesa)
+        ' The summed payments over the summed allocations, not the per-line percentages added.
+        Assert.Equal(800.0 / 1200 * 100, f.Total_GrauExecucaoOrcamentalDespesa, 9)
     End Sub
 
     <Fact>

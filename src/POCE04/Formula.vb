@@ -162,17 +162,16 @@ Namespace POCE04
         End Property
 
         ''' <summary>
-        ''' Adds up the per-line percentages of the summary lines. It does not divide the summed
-        ''' payments by the summed allocations.
+        ''' Divides the summed payments of the summary lines by their summed allocations. A zero
+        ''' total allocation yields 0.
         ''' </summary>
         Public ReadOnly Property Total_GrauExecucaoOrcamentalDespesa As Double
             Get
                 Dim Total As Double = 0
-                For Each item In Dados_
-                    If item.Economica.NullOrEmpty Then
-                        Total += item.GrauExecucaoOrcamentalDespesa
-                    End If
-                Next
+                Dim TotalDotacoes As Double = Total_DotacoesCorrigidas
+                If TotalDotacoes <> 0 Then
+                    Total = Total_DespesaPaga_Total / TotalDotacoes * 100
+                End If
                 Return Total
             End Get
         End Property
