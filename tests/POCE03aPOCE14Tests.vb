@@ -136,7 +136,7 @@ Public Class POCE03aPOCE14Tests
 
         Assert.Equal(1250.0, f.Total_ReceitaCobradaBruta_Total)
         Assert.Equal(1075.0, f.Total_ReceitaCobradaLiquida)
-        Assert.Equal(400.0, f.Total_ReceitaPorCobrarNoFinalDoAno)
+        Assert.Equal(300.0, f.Total_ReceitaPorCobrarNoFinalDoAno)
         Assert.Equal(1075.0 / 1500 * 100, f.Total_GrauExecucaoOrcamentalReceita, 9)
         Assert.Equal(75.0, f.Dados_(0).GrauExecucaoOrcamentalReceita)
     End Sub

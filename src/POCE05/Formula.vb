@@ -127,8 +127,8 @@ Public Class Formula
         Get
             Dim soma As Double = 0
             ' Built from the column totals, so it matches the sum of the row values. Example: 200
-            ' due at start + 1000 settled + 50 annulled - 900 collected gives 350.
-            soma = Me.Total_Receita_por_cobrar_noInicioDoAno + Me.Total_Receita_liquidada + Me.Total_Liquidacoes_anuladas - Me.Total_ReceitaCobradaBruta_Total
+            ' due at start + 1000 settled - 50 annulled - 900 collected gives 250.
+            soma = Me.Total_Receita_por_cobrar_noInicioDoAno + Me.Total_Receita_liquidada - Me.Total_Liquidacoes_anuladas - Me.Total_ReceitaCobradaBruta_Total
             Return soma
         End Get
     End Property
@@ -185,7 +185,7 @@ Public Class Formula
 
         ReadOnly Property [ReceitaPorCobrarNoFinalDoAno] As Double
             Get
-                Return Me.Receita_por_cobrar_noInicioDoAno + Me.Receita_liquidada + Me.Liquidacoes_anuladas - Me.ReceitaCobradaBruta_Total
+                Return Me.Receita_por_cobrar_noInicioDoAno + Me.Receita_liquidada - Me.Liquidacoes_anuladas - Me.ReceitaCobradaBruta_Total
             End Get
         End Property
 
