@@ -208,8 +208,8 @@ Public Class POCE03aPOCE14Tests
 
     <Theory>
     <InlineData(POCE14.Formula.TipoRelatorio.QuadroA21_Ensino_custosDiretosComunsIndiretos, "Quadro A21", "Ensino - Custos diretos", Nothing, False)>
-    <InlineData(POCE14.Formula.TipoRelatorio.QuadroA51_PrestacaoServicos, "Quadro A51", "Ação social escolar - Custos diretos", "Atividade", False)>
-    <InlineData(POCE14.Formula.TipoRelatorio.QuadroA71_ProducaoPropriaEntidade, "Quadro A71", "Custos não imputados - Custos diretos", Nothing, True)>
+    <InlineData(POCE14.Formula.TipoRelatorio.QuadroA51_PrestacaoServicos, "Quadro A51", "Prestação de serviços - Custos diretos", "Atividade", False)>
+    <InlineData(POCE14.Formula.TipoRelatorio.QuadroA71_ProducaoPropriaEntidade, "Quadro A71", "Produção própria da entidade - Custos diretos", Nothing, True)>
     Sub POCE14_TipoDecideQuadroTituloEColuna(tipo As POCE14.Formula.TipoRelatorio, quadro As String, titulo As String, campo1 As String, a71 As Boolean)
         Dim f As New POCE14.Formula With {.TipoRelatorioAimplementar = tipo}
         Assert.Equal(quadro, f.Quadro)

@@ -99,10 +99,10 @@ Namespace POCE14
 					ti = "Atividades de apoio aos utentes - Custos diretos"
 				End If
 				If Me.TipoRelatorioAimplementar = TipoRelatorio.QuadroA51_PrestacaoServicos Then
-					ti = "Ação social escolar - Custos diretos"
+					ti = "Prestação de serviços - Custos diretos"
 				End If
 				If Me.TipoRelatorioAimplementar = TipoRelatorio.QuadroA71_ProducaoPropriaEntidade Then
-					ti = "Custos não imputados - Custos diretos"
+					ti = "Produção própria da entidade - Custos diretos"
 				End If
 				If Me.TipoRelatorioAimplementar = TipoRelatorio.QuadroA12_AtividadesPrincipalEnsinoCcustosIndiretos Then
 					ti = "Atividades Principal Ensino - custos indiretos"
