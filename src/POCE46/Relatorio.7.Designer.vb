@@ -469,7 +469,7 @@ Partial Class Relatorio
         Me.TextBox49.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2R)
         Me.TextBox49.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox49.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox49.Value = "Fields.SomaB"
+        Me.TextBox49.Value = "= Format(""{0:0.00}"",Fields.SomaB)"
         '
         'TextBox48
         '
@@ -490,7 +490,7 @@ Partial Class Relatorio
         Me.TextBox48.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2R)
         Me.TextBox48.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox48.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox48.Value = "Fields.SomaK"
+        Me.TextBox48.Value = "= Format(""{0:0.00}"",Fields.SomaK)"
         '
         'TextBox47
         '
@@ -511,7 +511,7 @@ Partial Class Relatorio
         Me.TextBox47.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2R)
         Me.TextBox47.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox47.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox47.Value = "Fields.SomaR"
+        Me.TextBox47.Value = "= Format(""{0:0.00}"",Fields.SomaR)"
         '
         'TextBox46
         '
@@ -532,7 +532,7 @@ Partial Class Relatorio
         Me.TextBox46.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Point(2R)
         Me.TextBox46.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox46.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox46.Value = "Fields.SomaB1"
+        Me.TextBox46.Value = "= Format(""{0:0.00}"",Fields.SomaB1)"
         '
         'TextBox45
         '
