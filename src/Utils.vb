@@ -40,9 +40,9 @@ Friend Class Utils
 							End If
 						End If
 
-						' p must be of the type that declares the property, or SetValue
-						' throws.
-						kvp.Value.SetValue(p, value)
+						' The property of the same name is looked up on the type of p.
+						Dim pDestino = p.GetType.GetProperty(kvp.Key)
+						If pDestino.CanWrite Then pDestino.SetValue(p, value)
 					End If
 				End If
 			Next
@@ -180,9 +180,9 @@ Friend Class Utils
 			'REGRA ESPECIAL PARA OS VALORES A ADICIONAR A TOTAL
 			'EM QUE O GROUP TEM SUBGROUP
 			If g.ReportItem Is Nothing Then
-				' This leaves the whole method: groups filtered in earlier passes stay hidden,
-				' but no width is added to the column.
-				If g.ChildGroups(0).ReportItem Is Nothing Then Return
+				' This skips the group and leaves it visible; the other groups are still
+				' processed.
+				If g.ChildGroups(0).ReportItem Is Nothing Then Continue For
 				ValorToGrow += g.ChildGroups(0).ReportItem.Width
 			Else
 				ValorToGrow += g.ReportItem.Width
@@ -244,7 +244,7 @@ Friend Class Utils
 			'REGRA ESPECIAL PARA OS VALORES A ADICIONAR A TOTAL
 			'EM QUE O GROUP TEM SUBGROUP
 			If g.ReportItem Is Nothing Then
-				If g.ChildGroups(0).ReportItem Is Nothing Then Return
+				If g.ChildGroups(0).ReportItem Is Nothing Then Continue For
 				ValorToGrow += g.ChildGroups(0).ReportItem.Width
 			Else
 				ValorToGrow += g.ReportItem.Width
@@ -257,7 +257,7 @@ Friend Class Utils
 		Next
 
 		' O VALOR GANHO NOS CAMPOS OCULTO TEM QUE UNIFORMISSAR COM AS GROUPS VISIVEIS
-		Dim QtasColunas As Integer = table.ColumnGroups.Count - ListaGroupOculto.Count
+		Dim QtasColunas As Integer = table.ColumnGroups.Count - ListaGroupOculto.Where(Function(x) table.ColumnGroups.Contains(x)).Count
 		If QtasColunas > 0 Then
 			' Example: hidden widths total 4cm and the percent is 0.3, so column 0 gets 1.2cm;
 			' with three visible groups the other 2.8cm splits as 1.4cm to each of the two
@@ -266,10 +266,11 @@ Friend Class Utils
 			Dim ValorNaoAdicionarPrimCol As Telerik.Reporting.Drawing.Unit = ValorToGrow - ValorAdicionarPrimCol
 			table.Body.Columns(0).Width += ValorAdicionarPrimCol
 			table.Body(0, 0).ReportItem.Width = table.Body.Columns(0).Width
-			' With one visible group, only the percentage share is added and the rest of the
-			' freed width is not used.
-			If QtasColunas > 1 Then
-				Dim ValorAdicicionarNasOutrAsColunas As Telerik.Reporting.Drawing.Unit = ValorNaoAdicionarPrimCol / (QtasColunas - 1)
+			' With no visible group after the first, only the percentage share is added and the
+			' rest of the freed width is not used.
+			Dim QtasOutrasColunas As Integer = table.ColumnGroups.Skip(1).Count(Function(x) Not ListaGroupOculto.Contains(x))
+			If QtasOutrasColunas > 0 Then
+				Dim ValorAdicicionarNasOutrAsColunas As Telerik.Reporting.Drawing.Unit = ValorNaoAdicionarPrimCol / QtasOutrasColunas
 				' Top-level group i is taken to map to body column i; index 0 is skipped
 				' because it already got its share.
 				For i As Integer = 1 To table.ColumnGroups.Count - 1
