@@ -63,7 +63,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule9
         '
-        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("_63_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("= Fields._63_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule9.Style.Visible = False
         Me.Panel10.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule9})
         Me.Panel10.Docking = Telerik.Reporting.DockingStyle.Top
@@ -174,7 +174,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule10
         '
-        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("_66_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("= Fields._66_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule10.Style.Visible = False
         Me.Panel11.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule10})
         Me.Panel11.Docking = Telerik.Reporting.DockingStyle.Top
@@ -279,7 +279,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule11
         '
-        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("_67_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("= Fields._67_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule11.Style.Visible = False
         Me.Panel12.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule11})
         Me.Panel12.Docking = Telerik.Reporting.DockingStyle.Top

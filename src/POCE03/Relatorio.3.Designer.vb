@@ -36,7 +36,7 @@ Partial Public Class Relatorio
         '
         'Panel15
         '
-        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("_68CustoPerdas_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule9.Filters.Add(New Telerik.Reporting.Filter("= Fields._68CustoPerdas_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule9.Style.Visible = False
         Me.Panel15.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule9})
         Me.Panel15.Docking = Telerik.Reporting.DockingStyle.Top
@@ -252,7 +252,7 @@ Partial Public Class Relatorio
         '
         'Panel17
         '
-        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("_69_CustosPerdas_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule10.Filters.Add(New Telerik.Reporting.Filter("= Fields._69_CustosPerdas_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule10.Style.Visible = False
         Me.Panel17.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule10})
         Me.Panel17.Docking = Telerik.Reporting.DockingStyle.Top

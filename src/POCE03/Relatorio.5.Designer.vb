@@ -15,7 +15,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule11
         '
-        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("_72_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("= Fields._72_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule11.Filters.Add(New Telerik.Reporting.Filter("= Fields._72_Variação_da_produção_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule11.Style.Visible = False
         Me.Panel25.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule11})
@@ -192,7 +192,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule12
         '
-        FormattingRule12.Filters.Add(New Telerik.Reporting.Filter("_75_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule12.Filters.Add(New Telerik.Reporting.Filter("= Fields._75_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule12.Style.Visible = False
         Me.Panel26.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule12})
         Me.Panel26.Docking = Telerik.Reporting.DockingStyle.Top
@@ -299,7 +299,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule13
         '
-        FormattingRule13.Filters.Add(New Telerik.Reporting.Filter("_73_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule13.Filters.Add(New Telerik.Reporting.Filter("= Fields._73_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule13.Style.Visible = False
         Me.Panel27.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule13})
         Me.Panel27.Docking = Telerik.Reporting.DockingStyle.Top
@@ -406,7 +406,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule14
         '
-        FormattingRule14.Filters.Add(New Telerik.Reporting.Filter("_74_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule14.Filters.Add(New Telerik.Reporting.Filter("= Fields._74_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule14.Style.Visible = False
         Me.Panel28.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule14})
         Me.Panel28.Docking = Telerik.Reporting.DockingStyle.Top
@@ -513,7 +513,7 @@ Partial Public Class Relatorio
         '
         'FormattingRule15
         '
-        FormattingRule15.Filters.Add(New Telerik.Reporting.Filter("_741_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule15.Filters.Add(New Telerik.Reporting.Filter("= Fields._741_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule15.Style.Visible = False
         Me.Panel29.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule15})
         Me.Panel29.Docking = Telerik.Reporting.DockingStyle.Top

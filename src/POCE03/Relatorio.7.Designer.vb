@@ -30,7 +30,7 @@ Partial Class Relatorio
         Me.TextBox435.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox435.StyleName = ""
         Me.TextBox435.Value = "= Format(""{0:0.00}"",Fields.Total_D_N1)"
-        FormattingRule79.Filters.Add(New Telerik.Reporting.Filter("_79Proveitos_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        FormattingRule79.Filters.Add(New Telerik.Reporting.Filter("= Fields._79Proveitos_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         FormattingRule79.Style.Visible = false
         Me.Panel35.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {FormattingRule79})
         Me.Panel35.Docking = Telerik.Reporting.DockingStyle.Top

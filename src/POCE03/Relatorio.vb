@@ -95,7 +95,7 @@ Partial Public Class Relatorio
         '
         'formattingRule1
         '
-        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("_61_Materias_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule1.Filters.Add(New Telerik.Reporting.Filter("= Fields._61_Materias_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule1.Style.Visible = False
         Me.Panel5.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule1})
         Me.Panel5.Docking = Telerik.Reporting.DockingStyle.Top
@@ -198,7 +198,7 @@ Partial Public Class Relatorio
         '
         'formattingRule2
         '
-        formattingRule2.Filters.Add(New Telerik.Reporting.Filter("_62_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule2.Filters.Add(New Telerik.Reporting.Filter("= Fields._62_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule2.Style.Visible = False
         Me.Panel6.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule2})
         Me.Panel6.Docking = Telerik.Reporting.DockingStyle.Top
@@ -392,7 +392,7 @@ Partial Public Class Relatorio
         '
         'formattingRule3
         '
-        formattingRule3.Filters.Add(New Telerik.Reporting.Filter("_641_642_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule3.Filters.Add(New Telerik.Reporting.Filter("= Fields._641_642_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule3.Style.Visible = False
         Me.Panel8.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule3})
         Me.Panel8.Docking = Telerik.Reporting.DockingStyle.Top
@@ -491,7 +491,7 @@ Partial Public Class Relatorio
         '
         'formattingRule4
         '
-        formattingRule4.Filters.Add(New Telerik.Reporting.Filter("_643_648_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
+        formattingRule4.Filters.Add(New Telerik.Reporting.Filter("= Fields._643_648_NaoTemValores", Telerik.Reporting.FilterOperator.Equal, "true"))
         formattingRule4.Style.Visible = False
         Me.Panel9.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4})
         Me.Panel9.Docking = Telerik.Reporting.DockingStyle.Top
