@@ -39,10 +39,10 @@ Public Class Formula
         Get
             Dim _retorno As String = Nothing
             _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA42_AtividadesApoioUtentes, "Actividades de apoio aos utentes - Custos diretos (com imputação de custos p/aluno)", _retorno)
-            _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA52_PrestacaoServicos_CustosTotaisExercicioEconomico, "Ação social escolar - Custos diretos (com imputação de custos p/aluno)", _retorno)
+            _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA52_PrestacaoServicos_CustosTotaisExercicioEconomico, "Prestação de serviços - Custos diretos (com imputação de custos p/aluno)", _retorno)
             _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA53_PrestacaoServicos_CustosTotaisActividadesConcluidas, "Prestação de serviços (custos totais de actividades concluídas)", _retorno)
             _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA55_PrestacaoServicos_CustosTotaisActividadesNConcluidas, "Prestação de serviços (custos totais de actividades não concluídas)", _retorno)
-            _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA72_ProducaoPropriaEntidade_CustosTotaisExercicioEconomico, "Custos não imputados - Custos diretos (Com imputação de custo p/aluno)", _retorno)
+            _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA72_ProducaoPropriaEntidade_CustosTotaisExercicioEconomico, "Produção para a própria entidade - Custos diretos (Com imputação de custo p/aluno)", _retorno)
             _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA73_ProducaoPropriaEntidade_CustosTotaisProducaoAcabada, "Produção para a própria entidade (custos totais de produção acabada)", _retorno)
             _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA75_ProducaoPropriaEntidade_CustosTotaisBensProdutosNconcluidos, "Produção para a própria entidade (custos totais de bens ou produtos não concluidos)", _retorno)
             _retorno = If(TipoRelatorioAimplementar = TipoRelatorio.QuadroA61_ProjetosOutrasAtividades_CustosDiretos, "Projetos e outras atividades - custos diretos", _retorno)
