@@ -1061,7 +1061,7 @@ Partial Class C011
         Group1.Name = "group2"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.PageFooterSection1})
-        Me.Name = "C062"
+        Me.Name = "C011"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New MarginsU(Unit.Mm(5.0R), Unit.Mm(5.0R), Unit.Mm(0.0R), Unit.Mm(10.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

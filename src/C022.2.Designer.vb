@@ -482,7 +482,7 @@ Partial Class C022
         group11.Name = "group2"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {group11})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.PageFooterSection1, Me.ReportFooterSection1})
-        Me.Name = "C062"
+        Me.Name = "C022"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(5R), Telerik.Reporting.Drawing.Unit.Mm(5R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(10R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

@@ -799,7 +799,7 @@ Partial Class C022s
         '
         Me.DataSource = Me.ObjectDataSource1
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.PageFooterSection1, Me.ReportFooterSection1})
-        Me.Name = "C062"
+        Me.Name = "C022s"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

@@ -545,7 +545,7 @@ Partial Class C031
         Group1.Name = "group2"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.PageFooterSection1})
-        Me.Name = "C062"
+        Me.Name = "C031"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

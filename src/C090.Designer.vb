@@ -590,7 +590,7 @@ Group1.GroupHeader = Me.groupHeaderSection
 Group1.Name = "group2"
 Me.Groups.AddRange(New Telerik.Reporting.Group() {Group1})
 Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.PageFooterSection1})
-Me.Name = "C062"
+Me.Name = "C090"
 Me.PageSettings.Landscape = false
 Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(5R), Telerik.Reporting.Drawing.Unit.Mm(5R), Telerik.Reporting.Drawing.Unit.Mm(0R), Telerik.Reporting.Drawing.Unit.Mm(10R))
 Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

@@ -443,7 +443,7 @@ Partial Class C106
         Group2.Name = "group2"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {Group2})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection, Me.groupFooterSection, Me.pageHeaderSection1, Me.detail, Me.PageFooterSection1})
-        Me.Name = "C062"
+        Me.Name = "C106"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(5.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

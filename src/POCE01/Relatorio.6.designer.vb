@@ -333,7 +333,7 @@ Partial Class Relatorio
         group17.Name = "group7"
         Me.Groups.AddRange(New Telerik.Reporting.Group() {group1, group3, group4, group5, group6, group7, group8, group9, group10, group11, group12, group13, group14, group15, group16, group17})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection20, Me.groupFooterSection20, Me.groupHeaderSection19, Me.groupFooterSection19, Me.groupHeaderSection18, Me.groupFooterSection18, Me.groupHeaderSection17, Me.groupFooterSection17, Me.groupHeaderSection16, Me.groupFooterSection16, Me.groupHeaderSection9, Me.groupFooterSection9, Me.groupHeaderSection8, Me.groupFooterSection8, Me.groupHeaderSection7, Me.groupFooterSection7, Me.groupHeaderSection6, Me.groupFooterSection6, Me.groupHeaderSection5, Me.groupFooterSection5, Me.groupHeaderSection10, Me.groupFooterSection10, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection3, Me.groupFooterSection3, Me.groupHeaderSection4, Me.groupFooterSection4, Me.detail, Me.PageHeaderSection1, Me.PageFooterSection1})
-        Me.Name = "POC01"
+        Me.Name = "POCE01"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(New Telerik.Reporting.Drawing.Unit(10R, Telerik.Reporting.Drawing.UnitType.Mm), New Telerik.Reporting.Drawing.Unit(10R, Telerik.Reporting.Drawing.UnitType.Mm), New Telerik.Reporting.Drawing.Unit(0R, Telerik.Reporting.Drawing.UnitType.Mm), New Telerik.Reporting.Drawing.Unit(3R, Telerik.Reporting.Drawing.UnitType.Mm))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4

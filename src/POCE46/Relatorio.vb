@@ -226,7 +226,7 @@ Partial Public Class Relatorio
         '
         Me.Groups.AddRange(New Telerik.Reporting.Group() {group19, group18, group17, group16, group15, group12, group11, group10, group9, group8, group13, group0, group4, group5, group6, group7})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.groupHeaderSection20, Me.groupFooterSection20, Me.groupHeaderSection19, Me.groupFooterSection19, Me.groupHeaderSection18, Me.groupFooterSection18, Me.groupHeaderSection17, Me.groupFooterSection17, Me.groupHeaderSection16, Me.groupFooterSection16, Me.groupHeaderSection9, Me.groupFooterSection9, Me.groupHeaderSection8, Me.groupFooterSection8, Me.groupHeaderSection7, Me.groupFooterSection7, Me.groupHeaderSection6, Me.groupFooterSection6, Me.groupHeaderSection5, Me.groupFooterSection5, Me.groupHeaderSection10, Me.groupFooterSection10, Me.groupHeaderSection, Me.groupFooterSection, Me.groupHeaderSection1, Me.groupFooterSection1, Me.groupHeaderSection2, Me.groupFooterSection2, Me.groupHeaderSection3, Me.groupFooterSection3, Me.groupHeaderSection4, Me.groupFooterSection4, Me.detail, Me.PageHeaderSection1, Me.PageFooterSection1})
-        Me.Name = "POC01"
+        Me.Name = "POCE46"
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins = New Telerik.Reporting.Drawing.MarginsU(Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(10.0R), Telerik.Reporting.Drawing.Unit.Mm(0.0R), Telerik.Reporting.Drawing.Unit.Mm(3.0R))
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
