@@ -1,5 +1,0 @@
-Namespace C059
-Partial Class Relatorio
-    Inherits Telerik.Reporting.Report
-End Class
-End Namespace

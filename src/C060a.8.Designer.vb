@@ -1,4 +1,0 @@
-Partial Class C060a
-    Inherits Telerik.Reporting.Report
-
-End Class
