@@ -1,4 +1,0 @@
-Partial Class FichaAmortizacoes
-    Inherits Telerik.Reporting.Report
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class FichaInventario
-    Inherits Telerik.Reporting.Report
-
-End Class

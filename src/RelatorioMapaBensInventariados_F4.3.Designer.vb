@@ -1,4 +1,0 @@
-Partial Class RelatorioMapaBensInventariados_F4
-    Inherits Telerik.Reporting.Report
-
-End Class
