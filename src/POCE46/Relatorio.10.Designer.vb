@@ -1,5 +1,0 @@
-Namespace POCE46
-Partial Public Class Relatorio
-    Inherits Telerik.Reporting.Report
-End Class
-End Namespace
