@@ -257,7 +257,7 @@ Friend Class Utils
 		Next
 
 		' O VALOR GANHO NOS CAMPOS OCULTO TEM QUE UNIFORMISSAR COM AS GROUPS VISIVEIS
-		Dim QtasColunas As Integer = table.ColumnGroups.Count - ListaGroupOculto.Where(Function(x) table.ColumnGroups.Contains(x)).Count
+		Dim QtasColunas As Integer = table.ColumnGroups.Where(Function(x) Not ListaGroupOculto.Contains(x)).Count
 		If QtasColunas > 0 Then
 			' Example: hidden widths total 4cm and the percent is 0.3, so column 0 gets 1.2cm;
 			' with three visible groups the other 2.8cm splits as 1.4cm to each of the two
